@@ -1,0 +1,55 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Help_HCenters As ContextMenuStrip
+    Friend WithEvents DescriptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Help_Square As ContextMenuStrip
+    Friend WithEvents MoreHelpToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents Help_Rectangle As ContextMenuStrip
+    Friend WithEvents MoreHelpToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents Help_HWidth As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents Help_CCenters As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents Help_CWidth As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents Help_DevelopmentHeight As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem7 As ToolStripMenuItem
+    Friend WithEvents Help_Benching As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem9 As ToolStripMenuItem
+    Friend WithEvents Help_MaxDepth As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem12 As ToolStripMenuItem
+    Friend WithEvents Help_WHDev As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem13 As ToolStripMenuItem
+    Friend WithEvents Help_PWidth As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem16 As ToolStripMenuItem
+    Friend WithEvents Help_PLength As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem18 As ToolStripMenuItem
+    Friend WithEvents Help_WHBenching As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem20 As ToolStripMenuItem
+    Friend WithEvents Help_BenchingHeight As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem22 As ToolStripMenuItem
+    Friend WithEvents Help_FOS As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem24 As ToolStripMenuItem
+    Friend WithEvents Help_Extraction As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem26 As ToolStripMenuItem
+    Friend WithEvents Help_PillarChart As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem28 As ToolStripMenuItem
+    Friend WithEvents Help_UCS As ContextMenuStrip
+    Friend WithEvents Help_disc As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem32 As ToolStripMenuItem
+    Friend WithEvents Help_Warnings As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem33 As ToolStripMenuItem
+    Friend WithEvents MainMenu1 As MainMenu
+    Friend WithEvents MenuItem7 As MenuItem
+    Friend WithEvents MenuItem8 As MenuItem
+    Friend WithEvents MenuItem12 As MenuItem
+    Friend WithEvents MenuItem15 As MenuItem
+    Friend WithEvents MenuItem21 As MenuItem
+    Friend WithEvents MenuItem23 As MenuItem
+    Friend WithEvents MenuItem24 As MenuItem
+    Friend WithEvents MenuItem25 As MenuItem
+    Friend WithEvents MenuItem26 As MenuItem
+    Friend WithEvents MenuItem28 As MenuItem
+    Friend WithEvents MenuItem29 As MenuItem
+End Class
