@@ -219,9 +219,9 @@ Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArg
         ' Both chart images are required; if either file is missing, the message at err0 is shown
         ' and End terminates the application.
         On Error GoTo err0
-        S = Application.StartupPath & "\pictures\" & "FOSchart.emf"
+        S = System.IO.Path.Combine(Application.StartupPath, "pictures", "FOSchart.emf")
         chartBlankImage = Image.FromFile(S)
-        S = Application.StartupPath & "\pictures\" & "FOSchart-cases.emf"
+        S = System.IO.Path.Combine(Application.StartupPath, "pictures", "FOSchart-cases.emf")
         chartCasehistImage = Image.FromFile(S)
 
         On Error GoTo err4

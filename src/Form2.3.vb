@@ -492,4 +492,57 @@ ErrorHand2:
         Exit Sub
     End Sub
 
+    Private Sub NumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged, _
+        NumericUpDown2.ValueChanged, NumericUpDown3.ValueChanged, NumericUpDown4.ValueChanged, NumericUpDown5.ValueChanged, _
+        NumericUpDown6.ValueChanged, NumericUpDown7.ValueChanged, NumericUpDown9.ValueChanged, NumericUpDown10.ValueChanged, _
+        NumericUpDown11.ValueChanged
+        updatepillar()
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged
+        squarepilla = RadioButton1.Checked
+        NumericUpDown3.Enabled = Not squarepilla
+        updatepillar()
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        NumericUpDown6.Enabled = CheckBox1.Checked
+        Label6.Enabled = CheckBox1.Checked
+        Label32.Enabled = CheckBox1.Checked
+        updatepillar()
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Form6.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Draws the layout in plan: three by three pillars on the heading and crosscut centres, with
+    ''' the openings between them, scaled so that three centres fit the box.
+    ''' </summary>
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
+        Dim scale As Double = Math.Min(PictureBox1.ClientSize.Width / Headingcent, PictureBox1.ClientSize.Height / Xcutcent) / 3
+        For i As Integer = 0 To 2
+            For j As Integer = 0 To 2
+                e.Graphics.FillRectangle(Brushes.DarkGray, CSng((roomw / 2 + i * Headingcent) * scale), _
+                    CSng((xcutw / 2 + j * Xcutcent) * scale), CSng(pwidth * scale), CSng(plength * scale))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Draws the chart picture, with the case histories while showCaseHist, and plots the
+    ''' development point and, when benching, the benched point: W:H 0-3 across, FOS 0-10 up.
+    ''' </summary>
+    Private Sub PictureBox2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox2.Paint
+        Dim w As Integer = PictureBox2.ClientSize.Width
+        Dim h As Integer = PictureBox2.ClientSize.Height
+        e.Graphics.DrawImage(IIf(showCaseHist, chartCasehistImage, chartBlankImage), 0, 0, w, h)
+        e.Graphics.FillEllipse(Brushes.Blue, CSng(minw / pheight / 3 * w - 5), CSng(h - pFOS / 10 * h - 5), 10, 10)
+        PictureBoxLegendBen.Visible = gotbench
+        If gotbench Then
+            e.Graphics.FillEllipse(Brushes.Red, CSng(minw / benchheight / 3 * w - 5), CSng(h - pFOSbench / 10 * h - 5), 10, 10)
+        End If
+    End Sub
+
 End Class

@@ -20,6 +20,10 @@ Partial Public Class Form2
         Help.ShowHelp(HelpForm, spath, HelpNavigator.TopicId, "204")
     End Sub
 
+    Private Sub MoreHelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoreHelpToolStripMenuItem1.Click
+        Help.ShowHelp(HelpForm, spath, HelpNavigator.TopicId, "203")
+    End Sub
+
     Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
         Help.ShowHelp(HelpForm, spath, HelpNavigator.TopicId, "207")
     End Sub
@@ -211,6 +215,13 @@ Partial Public Class Form2
     Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
         'Menu handler for exit
         Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the design on screen as the last session, which the next start restores.
+    ''' </summary>
+    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        WriteData(MyDocsPath() & "SPillarLast.ini")
     End Sub
 
     ''' <summary>

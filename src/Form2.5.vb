@@ -456,10 +456,9 @@ L_error:
 
 
     ''' <summary>
-    ''' Switches the joint inputs on or off to match CheckBox2 and invalidates earlier results. It
-    ''' has no Handles clause.
+    ''' Switches the joint inputs on or off to match CheckBox2 and invalidates earlier results.
     ''' </summary>
-    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         gotsimresults = False
         If CheckBox2.Checked Then
 
@@ -532,6 +531,59 @@ L_error:
 
     Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.Click
 
+    End Sub
+
+    ''' <summary>
+    ''' Fills the Summary tab and strArray, which Export writes and Print prints, with the heading,
+    ''' the inputs, the results, the warnings and the recommendations in the displayed units.
+    ''' </summary>
+    Private Sub textresults()
+        Dim lines As New List(Of String)
+        Dim u As String = Label26.Text
+        Dim s As String = Label31.Text
+        Dim sfac As Double = IIf(units = "Feet", 145, 1)
+
+        If printheading <> "" Then lines.Add(printheading)
+        lines.Add("Units: " & u & ", " & s)
+        lines.Add("")
+        lines.Add("INPUT")
+        lines.Add("Pillar shape: " & IIf(squarepilla, "Square", "Rectangular"))
+        lines.Add("Heading centers: " & Format(Headingcent * ftfac, "0.0") & " " & u)
+        lines.Add("Heading width: " & Format(roomw * ftfac, "0.0") & " " & u)
+        lines.Add("Crosscut centers: " & Format(Xcutcent * ftfac, "0.0") & " " & u)
+        lines.Add("Crosscut width: " & Format(xcutw * ftfac, "0.0") & " " & u)
+        lines.Add("Pillar width: " & Label22.Text & " " & u)
+        lines.Add("Pillar length: " & Label8.Text & " " & u)
+        lines.Add("Development height: " & Format(pheight * ftfac, "0.0") & " " & u)
+        If gotbench Then lines.Add("Bench height: " & Format(benchheight * ftfac, "0.0") & " " & u)
+        lines.Add("Cover depth: " & Format(cover * ftfac, "0.0") & " " & u)
+        lines.Add("Uniaxial compressive strength: " & NumericUpDown9.Value & " " & s)
+        If gotLJoint Then
+            lines.Add("Large discontinuity spacing: " & Format(LJspacing * ftfac, "0.0") & " " & u)
+            lines.Add("Large discontinuity dip: " & Format(ljdip * 180 / Math.PI, "0") & " degrees")
+        End If
+        lines.Add("")
+        lines.Add("RESULTS")
+        lines.Add("Development pillar strength: " & Format(pstrength * sfac, "0.0") & " " & s)
+        lines.Add("Development pillar stress: " & Format(pstress * sfac, "0.0") & " " & s)
+        lines.Add("Development FOS: " & Label23.Text)
+        lines.Add("Development W:H: " & Label37.Text)
+        If gotbench Then
+            lines.Add("Benched pillar strength: " & Format(pstrengthbench * sfac, "0.0") & " " & s)
+            lines.Add("Benched pillar stress: " & Format(pstressbench * sfac, "0.0") & " " & s)
+            lines.Add("Benched FOS: " & Label39.Text)
+            lines.Add("Benched W:H: " & Label40.Text)
+        End If
+        lines.Add("Extraction: " & Label38.Text & " %")
+        lines.Add("")
+        lines.Add("WARNINGS")
+        lines.AddRange(RichLabel37.Lines)
+        lines.Add("")
+        lines.Add("RECOMMENDATIONS")
+        lines.AddRange(RichLabel40.Lines)
+
+        strArray = lines.ToArray()
+        RichLabel22.Lines = strArray
     End Sub
 
 End Class

@@ -36,4 +36,23 @@ Module mathlib
 
     End Function
 
+    ''' <summary>
+    ''' Share of pillar strength that one large discontinuity takes from a pillar of the given W:H,
+    ''' 0 to 1. A plane at or below the 30 degree friction angle holds and takes nothing; a steeper
+    ''' one can slide by the part friction does not hold, 1 - tan(30)/tan(dip). It cuts the whole
+    ''' pillar while it runs out through both side walls (tan(dip) < 1 / (W:H)), and only
+    ''' 1 / (W:H * tan(dip)) of it when steeper, which falls to nothing for vertical planes.
+    ''' </summary>
+    Public Function DDF(ByVal dip As Double, ByVal wh As Double) As Double
+        If dip <= degrad(30) Or dip >= Math.PI / 2 Then Return 0
+        Return (1 - Math.Tan(degrad(30)) / Math.Tan(dip)) * Math.Min(1, 1 / (wh * Math.Tan(dip)))
+    End Function
+
+    ''' <summary>
+    ''' Share of pillars that a discontinuity crosses: the pillar width over the spacing, at most 1.
+    ''' </summary>
+    Public Function FF(ByVal width As Double, ByVal spacing As Double) As Double
+        Return Math.Min(1, width / spacing)
+    End Function
+
 End Module
