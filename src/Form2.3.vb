@@ -99,6 +99,7 @@ On Error GoTo ErrorHand
             linecount2 = 0
             Array.Clear(strarray2, 1, linecount2)
             addline2("S-Pillar can not update because the current pillar dimensions are invalid.  Please refer to the help section on dimension limits.")
+            ReDim Preserve strarray2(0 To linecount2)
             If linecount2 > 0 Then
                 RichLabel37.BackColor = Color.LightGoldenrodYellow
                 RichLabel37.SelectionFont = New Font("Arial", 10, FontStyle.Regular)

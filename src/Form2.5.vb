@@ -27,6 +27,9 @@ Partial Public Class Form2
 
             End If
 
+            ' No recalculation runs until every input holds its loaded value.
+            loadOK = False
+            unitlabels()
             ' Ranges are widened first so the converted values below can be assigned, since a
             ' Value outside Minimum..Maximum throws.
             NumericUpDown1.Minimum = 0 : NumericUpDown1.Maximum = 100000
@@ -291,7 +294,12 @@ err:
     ''' </summary>
     Private Sub LoadDefaultData()
 
+        ' No recalculation runs until every input holds its default value, and the pending
+        ' unreadable file is dealt with.
+        loadOK = False
+        versioncheck = 0
         units = "Feet"
+        unitlabels()
 
         Headingcent = 27.432333577176298
         roomw = 13.716166788588149
@@ -427,6 +435,7 @@ err:
         End If
         loadOK = True
         gotsimresults = False
+        updatepillar()
 
 
         Exit Sub
@@ -448,6 +457,16 @@ L_error:
         MsgBox("Errors getting data - out of range and defaults file not found ")
         loadOK = False
         Exit Sub
+    End Sub
+
+    ''' <summary>
+    ''' Shows the units of the design beside the inputs, as Form2_Load does.
+    ''' </summary>
+    Private Sub unitlabels()
+        For Each l As Label In New Label() {Label26, Label27, Label28, Label29, Label30, Label32, Label33, Label34, Label35, Label36}
+            l.Text = IIf(units = "Feet", "(ft)", "(m)")
+        Next
+        Label31.Text = IIf(units = "Feet", "(psi)", "(MPa)")
     End Sub
 
     Private Sub TabPage3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.Click
