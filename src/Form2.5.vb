@@ -563,7 +563,7 @@ L_error:
         Dim sfac As Double = IIf(units = "Feet", 145, 1)
 
         If printheading <> "" Then lines.Add(printheading)
-        lines.Add("Units: " & u & ", " & s)
+        lines.Add("Units: " & IIf(units = "Feet", MenuItem24.Text, MenuItem23.Text))
         lines.Add("")
         lines.Add("INPUT")
         lines.Add("Pillar shape: " & IIf(squarepilla, "Square", "Rectangular"))
