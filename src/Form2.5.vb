@@ -576,7 +576,7 @@ L_error:
         lines.Add("Development height: " & Format(pheight * ftfac, "0.0") & " " & u)
         If gotbench Then lines.Add("Bench height: " & Format(benchheight * ftfac, "0.0") & " " & u)
         lines.Add("Cover depth: " & Format(cover * ftfac, "0.0") & " " & u)
-        lines.Add("Uniaxial compressive strength: " & NumericUpDown9.Value & " " & s)
+        lines.Add("Uniaxial compressive strength: " & Format(ucs * sfac, "0") & " " & s)
         If gotLJoint Then
             lines.Add("Large discontinuity spacing: " & Format(LJspacing * ftfac, "0.0") & " " & u)
             lines.Add("Large discontinuity dip: " & Format(ljdip * 180 / Math.PI, "0") & " degrees")
