@@ -27,7 +27,7 @@ Partial Class About
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(364, 90)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "S-Pillar" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        Me.Label1.Text = "Room-and-pillar design for stone mines" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Designs room-and-pillar layouts for stone mines: pillar strength, stress, factor of safety, width-to-height ratio and extraction, " & _
             "with warnings and recommendations against the recommended design limits."
         '

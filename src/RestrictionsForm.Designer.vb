@@ -29,7 +29,7 @@ Partial Class RestrictionsForm
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(464, 190)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "S-Pillar is made for room-and-pillar stone mines within these limits, and warns when a design leaves them:" & _
+        Me.Label1.Text = "This program is made for room-and-pillar stone mines within these limits, and warns when a design leaves them:" & _
             Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "- Factor of safety (FOS) of at least 1.8 for the development and benched pillars." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "- Width-to-height (W:H) ratio of at least 0.8." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _

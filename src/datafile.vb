@@ -5,7 +5,7 @@
 ''' </summary>
 Module datafile
 
-    Const fileversion As String = "S-Pillar design 1"
+    Const fileversion As String = "Pillar design 1"
 
     Public Sub WriteData(ByVal path As String)
         System.IO.File.WriteAllLines(path, New String() {fileversion, units, Str(Headingcent), Str(roomw), _
