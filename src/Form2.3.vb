@@ -510,6 +510,7 @@ ErrorHand2:
         NumericUpDown6.Enabled = CheckBox1.Checked
         Label6.Enabled = CheckBox1.Checked
         Label32.Enabled = CheckBox1.Checked
+        PictureBoxLegendBen.Visible = CheckBox1.Checked
         updatepillar()
     End Sub
 
@@ -540,7 +541,6 @@ ErrorHand2:
         Dim h As Integer = PictureBox2.ClientSize.Height
         e.Graphics.DrawImage(IIf(showCaseHist, chartCasehistImage, chartBlankImage), 0, 0, w, h)
         e.Graphics.FillEllipse(Brushes.Blue, CSng(minw / pheight / 3 * w - 5), CSng(h - pFOS / 10 * h - 5), 10, 10)
-        PictureBoxLegendBen.Visible = gotbench
         If gotbench Then
             e.Graphics.FillEllipse(Brushes.Red, CSng(minw / benchheight / 3 * w - 5), CSng(h - pFOSbench / 10 * h - 5), 10, 10)
         End If

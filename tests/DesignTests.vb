@@ -32,6 +32,7 @@ Public Class DesignTests
         Dim f As Form2 = Start()
         f.CheckBox1.Checked = True
         Assert.True(f.NumericUpDown6.Enabled)
+        Assert.True(f.PictureBoxLegendBen.Visible)
         Assert.Equal("1.24", f.Label39.Text)
         Assert.Equal("0.75", f.Label40.Text)
         Assert.Contains("Warning: Benched FOS < 1.8.", f.RichLabel37.Text)
@@ -39,6 +40,7 @@ Public Class DesignTests
         Assert.Contains("The benched pillar design is outside of the recommended design area.", f.RichLabel40.Text)
         f.CheckBox1.Checked = False
         Assert.Equal("--", f.Label39.Text)
+        Assert.False(f.PictureBoxLegendBen.Visible)
     End Sub
 
     <Fact>
