@@ -72,6 +72,7 @@ Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArg
             mydocpath.Create()
         End If
         Dim S As String
+        Dim trieddefaults As Boolean = False
         S = Application.StartupPath
         S = MyDocsPath() & "SPillarLast.ini"
         'set default units
@@ -247,7 +248,7 @@ Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArg
             NumericUpDown9.Value = ucs
         End If
         ' Any assignment here that is out of range jumps to err1. That handler loads the defaults
-        ' file and resumes at the same statement.
+        ' file once and resumes at the same statement.
         On Error GoTo err1
         NumericUpDown1.Value = Headingcent * ftfac
         NumericUpDown2.Value = roomw * ftfac
@@ -270,7 +271,8 @@ err0:
         End
 err1:
         S = MyDocsPath() & "SpillarDefault.ini"
-        If System.IO.File.Exists(S) Then
+        If System.IO.File.Exists(S) And Not trieddefaults Then
+            trieddefaults = True
             GetData(S)
             MsgBox("Problems loading last data file - trying to load default values")
             loadOK = False
@@ -278,12 +280,13 @@ err1:
             ' from the defaults file.
             Resume
         End If
-        ' Without a defaults file the load stops here, so the remaining inputs keep their designer
-        ' values and the pillar is not redrawn.
+        ' Without a defaults file, or when its values fail too, the load stops here, so the
+        ' remaining inputs keep their designer values and the pillar is not redrawn.
         MsgBox("Errors getting data - out of range and defaults file not found")
         loadOK = False
         Exit Sub
 err4:
+        GoTo err1
     End Sub
 
 End Class

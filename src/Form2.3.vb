@@ -96,8 +96,8 @@ On Error GoTo ErrorHand
         ' A zero or negative pillar would give nonsense or invalid powers below, so the routine
         ' stops here. Results and labels from the previous run stay on screen.
         If pwidth < 0.1 Then
-            linecount2 = 0
             Array.Clear(strarray2, 1, linecount2)
+            linecount2 = 0
             addline2("S-Pillar can not update because the current pillar dimensions are invalid.  Please refer to the help section on dimension limits.")
             ReDim Preserve strarray2(0 To linecount2)
             If linecount2 > 0 Then
@@ -212,6 +212,8 @@ On Error GoTo ErrorHand
 
             If pstressbench > 0 Then
                 pFOSbench = pstrengthbench / pstressbench
+            Else
+                pFOSbench = 0
             End If
             Label39.Text = Format(pFOSbench, "#0.00")
         Else
@@ -239,7 +241,7 @@ On Error GoTo ErrorHand
 
         Label20.Visible = FALSE
 
-        If pFOS > 10 Or minw / pheight > 3 Or pFOSbench > 10 Or minw / benchheight > 3 Then
+        If pFOS > 10 Or minw / pheight > 3 Or (gotbench And (pFOSbench > 10 Or minw / benchheight > 3)) Then
             Label20.Visible = TRUE
 
             ErrorProvider1.SetError(Label20, "A point is plotted out of the range of the chart.  Check the W:H ratio and/or factor of safety.")

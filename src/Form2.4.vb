@@ -189,7 +189,7 @@ Partial Public Class Form2
     Private Function PreparePrintDocument() As PrintDocument
         PreparePrintDocument = New PrintDocument()
 
-        PrintDocument.DocumentName = "S-Pillar Results"
+        PreparePrintDocument.DocumentName = "S-Pillar Results"
 
         ' The handler is attached to the new document that this function returns.
         AddHandler PreparePrintDocument.PrintPage, AddressOf Print_PrintPage
@@ -281,14 +281,16 @@ Partial Public Class Form2
                     Else
                         WriteData(loadfile)
                     End If
-                ' Choosing No discards the unsaved edits and goes through the same load steps as
-                ' the branch with no changes.
+                ' Choosing No discards the unsaved edits once a file is picked, and goes through the
+                ' same load steps as the branch with no changes.
                 Case MsgBoxResult.No
                     'Open file selection dialog, with .spd files filters, on the MyDocuments path
                     OpenFileDialog1.Filter = "S-Pillar files (*.spd)|*.spd|All files (*.*)|*.*"
                     OpenFileDialog1.InitialDirectory = MyDocsPath()
                     If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                         loadfile = OpenFileDialog1.FileName
+                    Else
+                        Exit Sub
                     End If
                     'Load data from spd file
                     LoadPillarDesign()
@@ -645,9 +647,10 @@ Partial Public Class Form2
             LoadDefaultData()
             LoadDefaultData()
             LoadDefaultData()
-            ' After defaults are restored, the title shows Untitled and the change counter is
-            ' zero. loadfile is not cleared here.
+            ' After defaults are restored, the title shows Untitled, the change counter is zero and
+            ' loadfile is cleared, so that Save asks for a new name.
             Me.Text = "S-Pillar - Untitled"
+            loadfile = ""
             savechangescount = 0
         Else
             'changes made, check for save
@@ -689,6 +692,7 @@ Partial Public Class Form2
                     LoadDefaultData()
                     LoadDefaultData()
                     Me.Text = "S-Pillar - Untitled"
+                    loadfile = ""
                     savechangescount = 0
                 Case MsgBoxResult.Cancel
                     'Do nothing (cancel action)

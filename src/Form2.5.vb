@@ -14,6 +14,7 @@ Partial Public Class Form2
     ''' "Feet", and metres and MPa otherwise.
     ''' </summary>
     Private Sub LoadPillarDesign()
+        Dim trieddefaults As Boolean = False
 
         If versioncheck = 1 Then
             LoadDefaultData()
@@ -203,20 +204,21 @@ Partial Public Class Form2
 
 
             Exit Sub
-' Falls back to SpillarDefault.ini in the startup folder. Resume runs the failing statement again,
-' now with the default values.
+' Falls back to SpillarDefault.ini in the startup folder, once. Resume runs the failing statement
+' again, now with the default values.
 err:
 
             loadfile = Application.StartupPath & "\SpillarDefault.ini"
-            If (System.IO.File.Exists(loadfile)) Then
+            If (System.IO.File.Exists(loadfile)) And Not trieddefaults Then
+                trieddefaults = True
                 GetData(loadfile)
                 MsgBox("Problems loading last data file - trying to load default values")
                 loadOK = False
                 Resume
             End If
 
-            ' Reached only when the defaults file is absent. The controls keep whatever was
-            ' assigned before the error.
+            ' Reached when the defaults file is absent or its values fail too. The controls keep
+            ' whatever was assigned before the error.
             MsgBox("Errors getting data - out of range and defaults file not found ")
             loadOK = False
 
@@ -255,6 +257,7 @@ err:
         If PrintDialog.ShowDialog() = DialogResult.OK Then
             PrintDialog.Document.Print()
         End If
+        PrintDialog.Dispose()
 
 
     End Sub
@@ -293,6 +296,7 @@ err:
     ''' psi and 80 degrees dip.
     ''' </summary>
     Private Sub LoadDefaultData()
+        Dim trieddefaults As Boolean = False
 
         ' No recalculation runs until every input holds its default value, and the pending
         ' unreadable file is dealt with.
@@ -444,10 +448,11 @@ err:
         MsgBox("form2 load error")
         Exit Sub
 
-' GetData reloads the defaults file, then Resume retries the assignment that failed.
+' GetData reloads the defaults file, once, then Resume retries the assignment that failed.
 L_error:
         loadfile = Application.StartupPath & "\SpillarDefault.ini"
-        If (System.IO.File.Exists(loadfile)) Then
+        If (System.IO.File.Exists(loadfile)) And Not trieddefaults Then
+            trieddefaults = True
             GetData(loadfile)
             MsgBox("Problems loading last data file - trying to load default values")
             loadOK = False

@@ -5,7 +5,7 @@ Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Stores the chosen strength in the current units, psi for "Feet" and MPa otherwise. Unknown
+    ''' Shows the chosen strength in the current units, psi for "Feet" and MPa otherwise. Unknown
     ''' and low strength both give 6400 psi or 44 MPa.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -13,6 +13,7 @@ Public Class Form6
         If RadioButton1.Checked Then
             If units = "Feet" Then
                 ucs = 6400
+                Rtype = "Unknown "
             Else
                 ucs = 44
                 Rtype = "Unknown "
@@ -22,6 +23,7 @@ Public Class Form6
         If RadioButton2.Checked Then
             If units = "Feet" Then
                 ucs = 6400
+                Rtype = "Low strength "
             Else
                 ucs = 44
                 Rtype = "Low strength "
@@ -47,6 +49,8 @@ Public Class Form6
 
         ' Setting a Value outside the current range of NumericUpDown9 throws.
         Form2.NumericUpDown9.Value = CDec(ucs)
+        ' ucs is held in MPa, as Form2 reads it from NumericUpDown9, also when the value is unchanged.
+        ucs = Form2.NumericUpDown9.Value / IIf(units = "Feet", 145, 1)
 
         Me.Close()
     End Sub
@@ -69,7 +73,7 @@ Public Class Form6
             Exit Sub
         End If
 
-        If Rtype = "Unknown" Then
+        If Rtype = "Unknown " Then
             RadioButton1.Select()
 
             Exit Sub

@@ -47,11 +47,19 @@ Public Class DesignTests
     Public Sub StrengthChosenFromTheTableReachesTheUcsInput()
         Dim f As Form2 = Start()
         Answer(Sub(g)
-                   CType(g, Form6).RadioButton3.Checked = True
+                   CType(g, Form6).RadioButton2.Checked = True
                    Press("Done")(g)
                End Sub)
         f.Button1.PerformClick()
         f.Button7.PerformClick()
+        Dim low As Boolean = False
+        Answer(Sub(g)
+                   low = g.ActiveControl Is CType(g, Form6).RadioButton2
+                   CType(g, Form6).RadioButton3.Checked = True
+                   Press("Done")(g)
+               End Sub)
+        f.Button7.PerformClick()
+        Assert.True(low)
         Assert.Equal(11900D, f.NumericUpDown9.Value)
         Assert.Equal("3.60", f.Label23.Text)
     End Sub

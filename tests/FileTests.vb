@@ -41,6 +41,9 @@ Public Class FileTests
         f.NumericUpDown5.Value = 5
         f.RadioButton1.Checked = True
         f.CheckBox2.Checked = False
+        Answer(Press("No"), Press("Cancel"))
+        f.MenuItem12.PerformClick()
+        Assert.Equal(5D, f.NumericUpDown5.Value)
         Answer(Press("No"), Press("Open", design))
         f.MenuItem12.PerformClick()
         AssertChangedDesign(f)
@@ -77,7 +80,11 @@ Public Class FileTests
     <Fact>
     Public Sub NewRestoresTheDefaults()
         Dim f As Form2 = Start()
+        Dim design As String = Path.Combine(folder, "c.spd")
         ChangeDesign(f)
+        Answer(Press("Save", design))
+        f.MenuItem4.PerformClick()
+        Dim saved As String = File.ReadAllText(design)
         Answer(Press("No"))
         f.MenuItem2.PerformClick()
         Assert.Equal("S-Pillar - Untitled", f.Text)
@@ -85,6 +92,9 @@ Public Class FileTests
         Assert.Equal(28D, f.NumericUpDown5.Value)
         Assert.False(f.CheckBox1.Checked)
         Assert.Equal("1.94", f.Label23.Text)
+        Answer(Press("Cancel"))
+        f.MenuItem8.PerformClick()
+        Assert.Equal(saved, File.ReadAllText(design))
     End Sub
 
     <Fact>

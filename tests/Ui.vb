@@ -21,9 +21,10 @@ Public MustInherit Class Ui
     End Function
 
     ''' <summary>
-    ''' Runs each action in turn on the next modal window that opens.
+    ''' Runs each action in turn on the next modal window that opens; the timer that does it is
+    ''' returned so that a test can stop it before all have run.
     ''' </summary>
-    Public Shared Sub Answer(ByVal ParamArray acts() As Action(Of Form))
+    Public Shared Function Answer(ByVal ParamArray acts() As Action(Of Form)) As Timer
         Dim queue As New Queue(Of Action(Of Form))(acts)
         Dim last As Form = Nothing
         Dim t As New Timer With {.Interval = 100}
@@ -38,7 +39,8 @@ Public MustInherit Class Ui
                                Next
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     ''' <summary>
     ''' Types the text into the window's text or file name box, when given, and clicks the button.
