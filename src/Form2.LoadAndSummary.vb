@@ -197,8 +197,8 @@ Partial Public Class Form2
                 RadioButton2.Checked = True
                 NumericUpDown3.Enabled = True
             End If
-            ' loadOK marks a completed load, and Label12_Click recalculates only while it is set.
-            ' Earlier simulation results no longer match these inputs.
+            ' loadOK marks a completed load, and CheckBox2_CheckedChanged recalculates only while it
+            ' is set. Earlier simulation results no longer match these inputs.
             loadOK = True
             gotsimresults = False
 
@@ -482,7 +482,7 @@ L_error:
     ''' <summary>
     ''' Switches the joint inputs on or off to match CheckBox2 and invalidates earlier results.
     ''' </summary>
-    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         gotsimresults = False
         If CheckBox2.Checked Then
 

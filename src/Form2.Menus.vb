@@ -345,20 +345,20 @@ Partial Public Class Form2
     End Sub
 
     Private Sub updatedimensionsft()
-        Dim height, minorwidth, majorwidth, sillheight, krheight, EQheight, bordwidth, disttofaceval, centerligthtval As Decimal
+        Dim headingcenters, headingwidth, xcutcenters, xcutwidth, devheight, benchedheight, jointspacing, coverdepth, strength As Decimal
         'recalculate dimensions
-        height = CType(NumericUpDown1.Value * 3.2808, Decimal)
-        minorwidth = CType(NumericUpDown2.Value * 3.2808, Decimal)
-        majorwidth = CType(NumericUpDown3.Value * 3.2808, Decimal)
-        sillheight = CType(NumericUpDown4.Value * 3.2808, Decimal)
-        krheight = CType(NumericUpDown5.Value * 3.2808, Decimal)
-        EQheight = CType(NumericUpDown6.Value * 3.2808, Decimal)
-        disttofaceval = CType(NumericUpDown7.Value * 3.2808, Decimal)
-        ' This value is a stress, shown in psi and MPa, so it uses 145 per MPa rather than the
-        ' length factor. For example, 30 MPa becomes 4350 psi, and 350 MPa becomes 50750 psi,
+        headingcenters = CType(NumericUpDown1.Value * 3.2808, Decimal)
+        headingwidth = CType(NumericUpDown2.Value * 3.2808, Decimal)
+        xcutcenters = CType(NumericUpDown3.Value * 3.2808, Decimal)
+        xcutwidth = CType(NumericUpDown4.Value * 3.2808, Decimal)
+        devheight = CType(NumericUpDown5.Value * 3.2808, Decimal)
+        benchedheight = CType(NumericUpDown6.Value * 3.2808, Decimal)
+        coverdepth = CType(NumericUpDown7.Value * 3.2808, Decimal)
+        ' The strength is shown in psi and MPa, so it uses 145 per MPa rather than the length
+        ' factor. For example, 30 MPa becomes 4350 psi, and 350 MPa becomes 50750 psi,
         ' which is capped at 50000.
-        centerligthtval = CType(NumericUpDown9.Value * 145.0, Decimal)
-        bordwidth = CType(NumericUpDown10.Value * 3.2808, Decimal)
+        strength = CType(NumericUpDown9.Value * 145.0, Decimal)
+        jointspacing = CType(NumericUpDown10.Value * 3.2808, Decimal)
         'update labels
         Label26.Text = "(ft)"
         Label27.Text = "(ft)"
@@ -373,7 +373,7 @@ Partial Public Class Form2
         Label36.Text = "(ft)"
         ' The explicit caps stop values from going over the feet maximums. For example, the 75 m
         ' maximum becomes 75 * 3.2808 = 246.06 ft, which is stored as 200.
-        If CType(minorwidth, Double) > 200 Then
+        If CType(headingwidth, Double) > 200 Then
             ' The wide 0 to 100000000 range is applied before Value is assigned because
             ' NumericUpDown throws if Value falls outside Minimum..Maximum. The meter-range bounds
             ' still in force would reject most foot values.
@@ -383,84 +383,84 @@ Partial Public Class Form2
         Else
             NumericUpDown2.Minimum = 0
             NumericUpDown2.Maximum = 100000000
-            NumericUpDown2.Value = minorwidth
+            NumericUpDown2.Value = headingwidth
         End If
-        If CType(height, Double) > 200 Then
+        If CType(headingcenters, Double) > 200 Then
             NumericUpDown1.Minimum = 0
             NumericUpDown1.Maximum = 100000000
             NumericUpDown1.Value = 200
         Else
             NumericUpDown1.Minimum = 0
             NumericUpDown1.Maximum = 100000000
-            NumericUpDown1.Value = height
+            NumericUpDown1.Value = headingcenters
         End If
-        If CType(majorwidth, Double) > 200 Then
+        If CType(xcutcenters, Double) > 200 Then
             NumericUpDown3.Minimum = 0
             NumericUpDown3.Maximum = 100000000
             NumericUpDown3.Value = 200
         Else
             NumericUpDown3.Minimum = 0
             NumericUpDown3.Maximum = 100000000
-            NumericUpDown3.Value = majorwidth
+            NumericUpDown3.Value = xcutcenters
         End If
-        If CType(sillheight, Double) > 200 Then
+        If CType(xcutwidth, Double) > 200 Then
             NumericUpDown4.Minimum = 0
             NumericUpDown4.Maximum = 100000000
             NumericUpDown4.Value = 200
         Else
             NumericUpDown4.Minimum = 0
             NumericUpDown4.Maximum = 100000000
-            NumericUpDown4.Value = sillheight
+            NumericUpDown4.Value = xcutwidth
         End If
-        If CType(krheight, Double) > 200 Then
+        If CType(devheight, Double) > 200 Then
             NumericUpDown5.Minimum = 0
             NumericUpDown5.Maximum = 100000000
             NumericUpDown5.Value = 200
         Else
             NumericUpDown5.Minimum = 0
             NumericUpDown5.Maximum = 100000000
-            NumericUpDown5.Value = krheight
+            NumericUpDown5.Value = devheight
         End If
-        If CType(EQheight, Double) > 200 Then
+        If CType(benchedheight, Double) > 200 Then
             NumericUpDown6.Minimum = 0
             NumericUpDown6.Maximum = 100000000
             NumericUpDown6.Value = 200
         Else
             NumericUpDown6.Minimum = 0
             NumericUpDown6.Maximum = 100000000
-            NumericUpDown6.Value = EQheight
+            NumericUpDown6.Value = benchedheight
         End If
-        ' Distance to face has its own scale. The 915 m maximum converts to 3001.9 ft, which is
+        ' Cover depth has its own scale. The 915 m maximum converts to 3001.9 ft, which is
         ' capped at 3000, and values below the 50 ft minimum are raised to it by the bounds set
         ' further down.
-        If CType(disttofaceval, Double) > 3000 Then
+        If CType(coverdepth, Double) > 3000 Then
             NumericUpDown7.Minimum = 0
             NumericUpDown7.Maximum = 100000000
             NumericUpDown7.Value = 3000
         Else
             NumericUpDown7.Minimum = 0
             NumericUpDown7.Maximum = 100000000
-            NumericUpDown7.Value = disttofaceval
+            NumericUpDown7.Value = coverdepth
         End If
         ' Whole-thousand values are not enforced. The Increment of 1000 only sets the step of the
         ' arrows, so a converted 4350 stays 4350.
-        If CType(centerligthtval, Double) > 50000 Then
+        If CType(strength, Double) > 50000 Then
             NumericUpDown9.Minimum = 0
             NumericUpDown9.Maximum = 100000000
             NumericUpDown9.Value = 50000
         Else
             NumericUpDown9.Minimum = 0
             NumericUpDown9.Maximum = 100000000
-            NumericUpDown9.Value = centerligthtval
+            NumericUpDown9.Value = strength
         End If
-        If CType(bordwidth, Double) > 500 Then
+        If CType(jointspacing, Double) > 500 Then
             NumericUpDown10.Minimum = 0
             NumericUpDown10.Maximum = 100000000
             NumericUpDown10.Value = 500
         Else
             NumericUpDown10.Minimum = 0
             NumericUpDown10.Maximum = 100000000
-            NumericUpDown10.Value = bordwidth
+            NumericUpDown10.Value = jointspacing
         End If
         ' The final bounds are set only after Value is assigned, because raising Minimum or
         ' lowering Maximum pulls a value that falls outside the range back into it. For example, a
@@ -487,17 +487,17 @@ Partial Public Class Form2
     End Sub
 
     Private Sub updatedimensionsm()
-        Dim height, minorwidth, majorwidth, sillheight, krheight, EQheight, bordwidth, disttofaceval, centerligthtval As Decimal
+        Dim headingcenters, headingwidth, xcutcenters, xcutwidth, devheight, benchedheight, jointspacing, coverdepth, strength As Decimal
         'recalculate dimensions
-        height = CType(NumericUpDown1.Value / 3.2808, Decimal)
-        minorwidth = CType(NumericUpDown2.Value / 3.2808, Decimal)
-        majorwidth = CType(NumericUpDown3.Value / 3.2808, Decimal)
-        sillheight = CType(NumericUpDown4.Value / 3.2808, Decimal)
-        krheight = CType(NumericUpDown5.Value / 3.2808, Decimal)
-        EQheight = CType(NumericUpDown6.Value / 3.2808, Decimal)
-        disttofaceval = CType(NumericUpDown7.Value / 3.2808, Decimal)
-        centerligthtval = CType(NumericUpDown9.Value / 145.0, Decimal)
-        bordwidth = CType(NumericUpDown10.Value / 3.2808, Decimal)
+        headingcenters = CType(NumericUpDown1.Value / 3.2808, Decimal)
+        headingwidth = CType(NumericUpDown2.Value / 3.2808, Decimal)
+        xcutcenters = CType(NumericUpDown3.Value / 3.2808, Decimal)
+        xcutwidth = CType(NumericUpDown4.Value / 3.2808, Decimal)
+        devheight = CType(NumericUpDown5.Value / 3.2808, Decimal)
+        benchedheight = CType(NumericUpDown6.Value / 3.2808, Decimal)
+        coverdepth = CType(NumericUpDown7.Value / 3.2808, Decimal)
+        strength = CType(NumericUpDown9.Value / 145.0, Decimal)
+        jointspacing = CType(NumericUpDown10.Value / 3.2808, Decimal)
         'update labels
         Label26.Text = "(m)"
         Label27.Text = "(m)"
@@ -512,90 +512,90 @@ Partial Public Class Form2
         Label36.Text = "(m)"
         ' In this direction the risk is falling below the meter minimums rather than going over
         ' the maximums. For example, 5 ft becomes 1.524 m, which is stored as 3.
-        If CType(minorwidth, Double) < 3 Then
+        If CType(headingwidth, Double) < 3 Then
             NumericUpDown2.Minimum = 0
             NumericUpDown2.Maximum = 100000000
             NumericUpDown2.Value = 3
         Else
             NumericUpDown2.Minimum = 0
             NumericUpDown2.Maximum = 100000000
-            NumericUpDown2.Value = minorwidth
+            NumericUpDown2.Value = headingwidth
         End If
-        If CType(height, Double) < 3 Then
+        If CType(headingcenters, Double) < 3 Then
             NumericUpDown1.Minimum = 0
             NumericUpDown1.Maximum = 100000000
             NumericUpDown1.Value = 3
         Else
             NumericUpDown1.Minimum = 0
             NumericUpDown1.Maximum = 100000000
-            NumericUpDown1.Value = height
+            NumericUpDown1.Value = headingcenters
         End If
-        If CType(majorwidth, Double) < 3 Then
+        If CType(xcutcenters, Double) < 3 Then
             NumericUpDown3.Minimum = 0
             NumericUpDown3.Maximum = 100000000
             NumericUpDown3.Value = 3
         Else
             NumericUpDown3.Minimum = 0
             NumericUpDown3.Maximum = 100000000
-            NumericUpDown3.Value = majorwidth
+            NumericUpDown3.Value = xcutcenters
         End If
-        If CType(sillheight, Double) < 3 Then
+        If CType(xcutwidth, Double) < 3 Then
             NumericUpDown4.Minimum = 0
             NumericUpDown4.Maximum = 100000000
             NumericUpDown4.Value = 3
         Else
             NumericUpDown4.Minimum = 0
             NumericUpDown4.Maximum = 100000000
-            NumericUpDown4.Value = sillheight
+            NumericUpDown4.Value = xcutwidth
         End If
-        If CType(krheight, Double) < 3 Then
+        If CType(devheight, Double) < 3 Then
             NumericUpDown5.Minimum = 0
             NumericUpDown5.Maximum = 100000000
             NumericUpDown5.Value = 3
         Else
             NumericUpDown5.Minimum = 0
             NumericUpDown5.Maximum = 100000000
-            NumericUpDown5.Value = krheight
+            NumericUpDown5.Value = devheight
         End If
-        If CType(EQheight, Double) < 3 Then
+        If CType(benchedheight, Double) < 3 Then
             NumericUpDown6.Minimum = 0
             NumericUpDown6.Maximum = 100000000
             NumericUpDown6.Value = 3
         Else
             NumericUpDown6.Minimum = 0
             NumericUpDown6.Maximum = 100000000
-            NumericUpDown6.Value = EQheight
+            NumericUpDown6.Value = benchedheight
         End If
-        ' Distance to face uses a minimum of 4 instead of 3. The 50 ft minimum becomes 15.24 m,
+        ' Cover depth uses a minimum of 4 instead of 3. The 50 ft minimum becomes 15.24 m,
         ' and 3000 ft becomes 914.4 m, which fits under the 915 maximum.
-        If CType(disttofaceval, Double) < 4 Then
+        If CType(coverdepth, Double) < 4 Then
             NumericUpDown7.Minimum = 0
             NumericUpDown7.Maximum = 100000000
             NumericUpDown7.Value = 4
         Else
             NumericUpDown7.Minimum = 0
             NumericUpDown7.Maximum = 100000000
-            NumericUpDown7.Value = disttofaceval
+            NumericUpDown7.Value = coverdepth
         End If
         ' For example, 1000 psi / 145 = 6.9 MPa, which is raised to 30. The 50000 psi maximum
         ' becomes 344.8 MPa, which is under the 350 limit.
-        If CType(centerligthtval, Double) < 30 Then
+        If CType(strength, Double) < 30 Then
             NumericUpDown9.Minimum = 0
             NumericUpDown9.Maximum = 100000000
             NumericUpDown9.Value = 30
         Else
             NumericUpDown9.Minimum = 0
             NumericUpDown9.Maximum = 100000000
-            NumericUpDown9.Value = centerligthtval
+            NumericUpDown9.Value = strength
         End If
-        If CType(bordwidth, Double) < 3 Then
+        If CType(jointspacing, Double) < 3 Then
             NumericUpDown10.Minimum = 0
             NumericUpDown10.Maximum = 100000000
             NumericUpDown10.Value = 3
         Else
             NumericUpDown10.Minimum = 0
             NumericUpDown10.Maximum = 100000000
-            NumericUpDown10.Value = bordwidth
+            NumericUpDown10.Value = jointspacing
         End If
         ' The same clamping rule as in the feet routine applies. Setting these bounds last pushes
         ' any stored value that is out of range to the nearest limit.
