@@ -40,7 +40,7 @@ Partial Public Class Form2
         Dim ftfacdisp As Double
         Dim miningstability As Boolean
 
-        miningstability = FALSE
+        miningstability = False
 
         ' While units are being switched, nothing is recalculated and the save counter is not
         ' bumped either.
@@ -239,10 +239,10 @@ On Error GoTo ErrorHand
             Label41.Enabled = False
         End If
 
-        Label20.Visible = FALSE
+        Label20.Visible = False
 
         If pFOS > 10 Or minw / pheight > 3 Or (gotbench And (pFOSbench > 10 Or minw / benchheight > 3)) Then
-            Label20.Visible = TRUE
+            Label20.Visible = True
 
             ErrorProvider1.SetError(Label20, "A point is plotted out of the range of the chart.  Check the W:H ratio and/or factor of safety.")
         End If

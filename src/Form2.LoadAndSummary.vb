@@ -48,26 +48,26 @@ Partial Public Class Form2
             ' 6400 psi.
             If units = "Feet" Then
                 ftfac = 3.2808
-                NumericUpDown9.Value = CDec(ucs * 145)
+                NumericUpDown9.Value = ucs * 145
             Else
                 ftfac = 1
-                NumericUpDown9.Value = CDec(ucs)
+                NumericUpDown9.Value = ucs
             End If
 
 
             ' Any assignment from here on that falls outside a control's range jumps to err.
             On Error GoTo err
-            NumericUpDown1.Value = CDec(Headingcent * ftfac)
-            NumericUpDown2.Value = CDec(roomw * ftfac)
-            NumericUpDown3.Value = CDec(Xcutcent * ftfac)
-            NumericUpDown4.Value = CDec(xcutw * ftfac)
-            NumericUpDown5.Value = CDec(pheight * ftfac)
-            NumericUpDown6.Value = CDec(benchheight * ftfac)
-            NumericUpDown7.Value = CDec(cover * ftfac)
+            NumericUpDown1.Value = Headingcent * ftfac
+            NumericUpDown2.Value = roomw * ftfac
+            NumericUpDown3.Value = Xcutcent * ftfac
+            NumericUpDown4.Value = xcutw * ftfac
+            NumericUpDown5.Value = pheight * ftfac
+            NumericUpDown6.Value = benchheight * ftfac
+            NumericUpDown7.Value = cover * ftfac
 
-            NumericUpDown10.Value = CDec(LJspacing * ftfac)
+            NumericUpDown10.Value = LJspacing * ftfac
             ' Dip is stored in radians and shown in degrees, so 1.396 rad shows as 80.
-            NumericUpDown11.Value = CDec(ljdip * 180 / 3.141592653589793)
+            NumericUpDown11.Value = ljdip * 180 / Math.PI
 
             If gotLJoint Then
                 NumericUpDown10.Enabled = True
@@ -382,25 +382,25 @@ err:
 
         If units = "Feet" Then
             ftfac = 3.2808
-            NumericUpDown9.Value = CDec(ucs * 145)
+            NumericUpDown9.Value = ucs * 145
         Else
             ftfac = 1
-            NumericUpDown9.Value = CDec(ucs)
+            NumericUpDown9.Value = ucs
         End If
 
 
         ' Only the value assignments fall back to the defaults file.
         On Error GoTo L_error
-        NumericUpDown1.Value = CDec(Headingcent * ftfac)
-        NumericUpDown2.Value = CDec(roomw * ftfac)
-        NumericUpDown3.Value = CDec(Xcutcent * ftfac)
-        NumericUpDown4.Value = CDec(xcutw * ftfac)
-        NumericUpDown5.Value = CDec(pheight * ftfac)
-        NumericUpDown6.Value = CDec(benchheight * ftfac)
-        NumericUpDown7.Value = CDec(cover * ftfac)
+        NumericUpDown1.Value = Headingcent * ftfac
+        NumericUpDown2.Value = roomw * ftfac
+        NumericUpDown3.Value = Xcutcent * ftfac
+        NumericUpDown4.Value = xcutw * ftfac
+        NumericUpDown5.Value = pheight * ftfac
+        NumericUpDown6.Value = benchheight * ftfac
+        NumericUpDown7.Value = cover * ftfac
 
-        NumericUpDown10.Value = CDec(LJspacing * ftfac)
-        NumericUpDown11.Value = CDec(ljdip * 180 / 3.141592653589793)
+        NumericUpDown10.Value = LJspacing * ftfac
+        NumericUpDown11.Value = ljdip * 180 / Math.PI
 
         If gotLJoint Then
             NumericUpDown10.Enabled = True

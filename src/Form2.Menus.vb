@@ -347,18 +347,18 @@ Partial Public Class Form2
     Private Sub updatedimensionsft()
         Dim headingcenters, headingwidth, xcutcenters, xcutwidth, devheight, benchedheight, jointspacing, coverdepth, strength As Decimal
         'recalculate dimensions
-        headingcenters = CType(NumericUpDown1.Value * 3.2808, Decimal)
-        headingwidth = CType(NumericUpDown2.Value * 3.2808, Decimal)
-        xcutcenters = CType(NumericUpDown3.Value * 3.2808, Decimal)
-        xcutwidth = CType(NumericUpDown4.Value * 3.2808, Decimal)
-        devheight = CType(NumericUpDown5.Value * 3.2808, Decimal)
-        benchedheight = CType(NumericUpDown6.Value * 3.2808, Decimal)
-        coverdepth = CType(NumericUpDown7.Value * 3.2808, Decimal)
+        headingcenters = NumericUpDown1.Value * 3.2808
+        headingwidth = NumericUpDown2.Value * 3.2808
+        xcutcenters = NumericUpDown3.Value * 3.2808
+        xcutwidth = NumericUpDown4.Value * 3.2808
+        devheight = NumericUpDown5.Value * 3.2808
+        benchedheight = NumericUpDown6.Value * 3.2808
+        coverdepth = NumericUpDown7.Value * 3.2808
         ' The strength is shown in psi and MPa, so it uses 145 per MPa rather than the length
         ' factor. For example, 30 MPa becomes 4350 psi, and 350 MPa becomes 50750 psi,
         ' which is capped at 50000.
-        strength = CType(NumericUpDown9.Value * 145.0, Decimal)
-        jointspacing = CType(NumericUpDown10.Value * 3.2808, Decimal)
+        strength = NumericUpDown9.Value * 145.0
+        jointspacing = NumericUpDown10.Value * 3.2808
         'update labels
         Label26.Text = "(ft)"
         Label27.Text = "(ft)"
@@ -373,7 +373,7 @@ Partial Public Class Form2
         Label36.Text = "(ft)"
         ' The explicit caps stop values from going over the feet maximums. For example, the 75 m
         ' maximum becomes 75 * 3.2808 = 246.06 ft, which is stored as 200.
-        If CType(headingwidth, Double) > 200 Then
+        If headingwidth > 200 Then
             ' The wide 0 to 100000000 range is applied before Value is assigned because
             ' NumericUpDown throws if Value falls outside Minimum..Maximum. The meter-range bounds
             ' still in force would reject most foot values.
@@ -385,7 +385,7 @@ Partial Public Class Form2
             NumericUpDown2.Maximum = 100000000
             NumericUpDown2.Value = headingwidth
         End If
-        If CType(headingcenters, Double) > 200 Then
+        If headingcenters > 200 Then
             NumericUpDown1.Minimum = 0
             NumericUpDown1.Maximum = 100000000
             NumericUpDown1.Value = 200
@@ -394,7 +394,7 @@ Partial Public Class Form2
             NumericUpDown1.Maximum = 100000000
             NumericUpDown1.Value = headingcenters
         End If
-        If CType(xcutcenters, Double) > 200 Then
+        If xcutcenters > 200 Then
             NumericUpDown3.Minimum = 0
             NumericUpDown3.Maximum = 100000000
             NumericUpDown3.Value = 200
@@ -403,7 +403,7 @@ Partial Public Class Form2
             NumericUpDown3.Maximum = 100000000
             NumericUpDown3.Value = xcutcenters
         End If
-        If CType(xcutwidth, Double) > 200 Then
+        If xcutwidth > 200 Then
             NumericUpDown4.Minimum = 0
             NumericUpDown4.Maximum = 100000000
             NumericUpDown4.Value = 200
@@ -412,7 +412,7 @@ Partial Public Class Form2
             NumericUpDown4.Maximum = 100000000
             NumericUpDown4.Value = xcutwidth
         End If
-        If CType(devheight, Double) > 200 Then
+        If devheight > 200 Then
             NumericUpDown5.Minimum = 0
             NumericUpDown5.Maximum = 100000000
             NumericUpDown5.Value = 200
@@ -421,7 +421,7 @@ Partial Public Class Form2
             NumericUpDown5.Maximum = 100000000
             NumericUpDown5.Value = devheight
         End If
-        If CType(benchedheight, Double) > 200 Then
+        If benchedheight > 200 Then
             NumericUpDown6.Minimum = 0
             NumericUpDown6.Maximum = 100000000
             NumericUpDown6.Value = 200
@@ -433,7 +433,7 @@ Partial Public Class Form2
         ' Cover depth has its own scale. The 915 m maximum converts to 3001.9 ft, which is
         ' capped at 3000, and values below the 50 ft minimum are raised to it by the bounds set
         ' further down.
-        If CType(coverdepth, Double) > 3000 Then
+        If coverdepth > 3000 Then
             NumericUpDown7.Minimum = 0
             NumericUpDown7.Maximum = 100000000
             NumericUpDown7.Value = 3000
@@ -444,7 +444,7 @@ Partial Public Class Form2
         End If
         ' Whole-thousand values are not enforced. The Increment of 1000 only sets the step of the
         ' arrows, so a converted 4350 stays 4350.
-        If CType(strength, Double) > 50000 Then
+        If strength > 50000 Then
             NumericUpDown9.Minimum = 0
             NumericUpDown9.Maximum = 100000000
             NumericUpDown9.Value = 50000
@@ -453,7 +453,7 @@ Partial Public Class Form2
             NumericUpDown9.Maximum = 100000000
             NumericUpDown9.Value = strength
         End If
-        If CType(jointspacing, Double) > 500 Then
+        If jointspacing > 500 Then
             NumericUpDown10.Minimum = 0
             NumericUpDown10.Maximum = 100000000
             NumericUpDown10.Value = 500
@@ -489,15 +489,15 @@ Partial Public Class Form2
     Private Sub updatedimensionsm()
         Dim headingcenters, headingwidth, xcutcenters, xcutwidth, devheight, benchedheight, jointspacing, coverdepth, strength As Decimal
         'recalculate dimensions
-        headingcenters = CType(NumericUpDown1.Value / 3.2808, Decimal)
-        headingwidth = CType(NumericUpDown2.Value / 3.2808, Decimal)
-        xcutcenters = CType(NumericUpDown3.Value / 3.2808, Decimal)
-        xcutwidth = CType(NumericUpDown4.Value / 3.2808, Decimal)
-        devheight = CType(NumericUpDown5.Value / 3.2808, Decimal)
-        benchedheight = CType(NumericUpDown6.Value / 3.2808, Decimal)
-        coverdepth = CType(NumericUpDown7.Value / 3.2808, Decimal)
-        strength = CType(NumericUpDown9.Value / 145.0, Decimal)
-        jointspacing = CType(NumericUpDown10.Value / 3.2808, Decimal)
+        headingcenters = NumericUpDown1.Value / 3.2808
+        headingwidth = NumericUpDown2.Value / 3.2808
+        xcutcenters = NumericUpDown3.Value / 3.2808
+        xcutwidth = NumericUpDown4.Value / 3.2808
+        devheight = NumericUpDown5.Value / 3.2808
+        benchedheight = NumericUpDown6.Value / 3.2808
+        coverdepth = NumericUpDown7.Value / 3.2808
+        strength = NumericUpDown9.Value / 145.0
+        jointspacing = NumericUpDown10.Value / 3.2808
         'update labels
         Label26.Text = "(m)"
         Label27.Text = "(m)"
@@ -512,7 +512,7 @@ Partial Public Class Form2
         Label36.Text = "(m)"
         ' In this direction the risk is falling below the meter minimums rather than going over
         ' the maximums. For example, 5 ft becomes 1.524 m, which is stored as 3.
-        If CType(headingwidth, Double) < 3 Then
+        If headingwidth < 3 Then
             NumericUpDown2.Minimum = 0
             NumericUpDown2.Maximum = 100000000
             NumericUpDown2.Value = 3
@@ -521,7 +521,7 @@ Partial Public Class Form2
             NumericUpDown2.Maximum = 100000000
             NumericUpDown2.Value = headingwidth
         End If
-        If CType(headingcenters, Double) < 3 Then
+        If headingcenters < 3 Then
             NumericUpDown1.Minimum = 0
             NumericUpDown1.Maximum = 100000000
             NumericUpDown1.Value = 3
@@ -530,7 +530,7 @@ Partial Public Class Form2
             NumericUpDown1.Maximum = 100000000
             NumericUpDown1.Value = headingcenters
         End If
-        If CType(xcutcenters, Double) < 3 Then
+        If xcutcenters < 3 Then
             NumericUpDown3.Minimum = 0
             NumericUpDown3.Maximum = 100000000
             NumericUpDown3.Value = 3
@@ -539,7 +539,7 @@ Partial Public Class Form2
             NumericUpDown3.Maximum = 100000000
             NumericUpDown3.Value = xcutcenters
         End If
-        If CType(xcutwidth, Double) < 3 Then
+        If xcutwidth < 3 Then
             NumericUpDown4.Minimum = 0
             NumericUpDown4.Maximum = 100000000
             NumericUpDown4.Value = 3
@@ -548,7 +548,7 @@ Partial Public Class Form2
             NumericUpDown4.Maximum = 100000000
             NumericUpDown4.Value = xcutwidth
         End If
-        If CType(devheight, Double) < 3 Then
+        If devheight < 3 Then
             NumericUpDown5.Minimum = 0
             NumericUpDown5.Maximum = 100000000
             NumericUpDown5.Value = 3
@@ -557,7 +557,7 @@ Partial Public Class Form2
             NumericUpDown5.Maximum = 100000000
             NumericUpDown5.Value = devheight
         End If
-        If CType(benchedheight, Double) < 3 Then
+        If benchedheight < 3 Then
             NumericUpDown6.Minimum = 0
             NumericUpDown6.Maximum = 100000000
             NumericUpDown6.Value = 3
@@ -568,7 +568,7 @@ Partial Public Class Form2
         End If
         ' Cover depth uses a minimum of 4 instead of 3. The 50 ft minimum becomes 15.24 m,
         ' and 3000 ft becomes 914.4 m, which fits under the 915 maximum.
-        If CType(coverdepth, Double) < 4 Then
+        If coverdepth < 4 Then
             NumericUpDown7.Minimum = 0
             NumericUpDown7.Maximum = 100000000
             NumericUpDown7.Value = 4
@@ -579,7 +579,7 @@ Partial Public Class Form2
         End If
         ' For example, 1000 psi / 145 = 6.9 MPa, which is raised to 30. The 50000 psi maximum
         ' becomes 344.8 MPa, which is under the 350 limit.
-        If CType(strength, Double) < 30 Then
+        If strength < 30 Then
             NumericUpDown9.Minimum = 0
             NumericUpDown9.Maximum = 100000000
             NumericUpDown9.Value = 30
@@ -588,7 +588,7 @@ Partial Public Class Form2
             NumericUpDown9.Maximum = 100000000
             NumericUpDown9.Value = strength
         End If
-        If CType(jointspacing, Double) < 3 Then
+        If jointspacing < 3 Then
             NumericUpDown10.Minimum = 0
             NumericUpDown10.Maximum = 100000000
             NumericUpDown10.Value = 3

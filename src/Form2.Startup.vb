@@ -44,10 +44,8 @@ Partial Public Class Form2
     Dim changeunits As Boolean
 
     Public Function MyDocsPath() As String
-        Dim S As String
         ' The trailing backslash lets callers append a file name directly.
-        S = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal).ToString & "\S-Pillar\"
-        Return S
+        Return System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\S-Pillar\"
     End Function
 
     Dim spath As String
@@ -73,7 +71,6 @@ Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArg
         End If
         Dim S As String
         Dim trieddefaults As Boolean = False
-        S = Application.StartupPath
         S = MyDocsPath() & "SPillarLast.ini"
         'set default units
         units = "Feet"

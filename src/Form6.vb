@@ -48,7 +48,7 @@ Public Class Form6
         End If
 
         ' Setting a Value outside the current range of NumericUpDown9 throws.
-        Form2.NumericUpDown9.Value = CDec(ucs)
+        Form2.NumericUpDown9.Value = ucs
         ' ucs is held in MPa, as Form2 reads it from NumericUpDown9, also when the value is unchanged.
         ucs = Form2.NumericUpDown9.Value / IIf(units = "Feet", 145, 1)
 
@@ -59,15 +59,13 @@ Public Class Form6
     ''' Preselects an option from the stored ucs: above 130 picks high strength, above 70 moderate.
     ''' </summary>
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim tempsgl As Double
-        tempsgl = ucs
-        If tempsgl > 130 Then
+        If ucs > 130 Then
             RadioButton4.Select()
 
             Exit Sub
         End If
 
-        If tempsgl > 70 Then
+        If ucs > 70 Then
             RadioButton3.Select()
 
             Exit Sub

@@ -26,13 +26,7 @@ Module mathlib
     ''' </summary>
     Public Function degrad(ByVal aval As Decimal) As Double
 
-
-        Dim x As Double
-        Dim pi As Double
-        pi = 4 * Math.Atan(1)
-
-        x = CDbl(aval / 180) * pi
-        degrad = x
+        degrad = aval / 180 * Math.PI
 
     End Function
 
